@@ -94,6 +94,16 @@ Public Class Aktualizace1
 
     End Sub
 
+    ''' <summary>
+    ''' The advertising part: an unregistered copy shows the about form, with its advertisers' links,
+    ''' until its OK is pressed.
+    ''' </summary>
+    Public Sub start()
+        If deklarace._security.je = False Then
+            about.ShowDialog()
+        End If
+    End Sub
+
 
 
 
@@ -104,7 +114,7 @@ Public Class Aktualizace1
 
         'Smažu soubor, pokud existuje
         Try
-            My.Computer.FileSystem.DeleteFile(m_souborSVerzi, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+            FileIO.FileSystem.DeleteFile(m_souborSVerzi, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
         Catch ex As Exception
         End Try
 
@@ -129,7 +139,7 @@ Public Class Aktualizace1
             End If
 
             'Smažu soubor, pokud existuje
-            My.Computer.FileSystem.DeleteFile(m_souborSVerzi, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
+            FileIO.FileSystem.DeleteFile(m_souborSVerzi, UIOption.OnlyErrorDialogs, RecycleOption.DeletePermanently)
 
 
         Catch ex As Exception

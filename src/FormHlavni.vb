@@ -88,12 +88,8 @@ Public Class FormHlavni
     End Sub
 
 
-    ''' <summary>
-    ''' End stops the process at once without raising FormClosing, so the last-run date and the
-    ''' chosen language are not saved when quitting from this button.
-    ''' </summary>
     Private Sub ToolStripKonec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripKonec.Click
-        End
+        Me.Close()
     End Sub
     Private Sub ToolStripVzkazy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripVzkazy.Click
         System.Diagnostics.Process.Start("http://roulettehelp.example/vzkazy.html")
@@ -146,6 +142,10 @@ Public Class FormHlavni
         deklarace._cVelkyMartingale.zmenJazyk(jaky)
         deklarace._cAntiMantingale.zmenJazyk(jaky)
         deklarace._cFibonacci.zmenJazyk(jaky)
+        deklarace._cAntiDalembert.zmenJazyk(jaky)
+        deklarace._cAntiFibonacci.zmenJazyk(jaky)
+        deklarace._cOscar.zmenJazyk(jaky)
+        deklarace._cdveNahoruDveDolu.zmenJazyk(jaky)
     End Sub
 
     ''' <summary>

@@ -3,7 +3,7 @@ Public Class security1
     Private je1 As Boolean = False
     Private souborSLicenci As String = Application.StartupPath & "\licence.dat"
     Private mem As String = My.Computer.Info.TotalPhysicalMemory.ToString
-    Private drive As New IO.DriveInfo("C:\")
+    Private drive As New IO.DriveInfo(IO.Path.GetPathRoot(Application.StartupPath))
     Private text As String
     Private ko As String
 

@@ -66,7 +66,7 @@ Partial Public Class systemAntiDalembert
 
     End Sub
 
-    Public Sub vypoctiTah()
+    Public Overridable Sub vypoctiTah()
 
         If jeNula() = True Then
 
@@ -123,7 +123,7 @@ Partial Public Class systemAntiDalembert
 
     End Sub
 
-    Public Sub vyhra(ByVal barva As Byte)
+    Public Overridable Sub vyhra(ByVal barva As Byte)
 
         '1. Připočtu do Celkový PROFIT  SÉRIE SÁZKY
         hra(barva).celkemProfit = hra(barva).celkemProfit + hra(barva).serieSazka
@@ -143,7 +143,7 @@ Partial Public Class systemAntiDalembert
 
     End Sub
 
-    Public Sub prohra(ByVal barva As Byte)
+    Public Overridable Sub prohra(ByVal barva As Byte)
 
         'Pokud je série od 1 do MAX, tak zvyš
         If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then

@@ -67,7 +67,7 @@ Partial Public Class systemAntiFibonacci
 
     End Sub
 
-    Public Sub vypoctiTah()
+    Public Overridable Sub vypoctiTah()
 
         If jeNula() = True Then
 

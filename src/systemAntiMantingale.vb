@@ -67,7 +67,7 @@ Partial Public Class systemAntiMantingale
 
     End Sub
 
-    Public Sub vypoctiTah()
+    Public Overridable Sub vypoctiTah()
 
         If jeNula() = True Then
 
@@ -123,7 +123,7 @@ Partial Public Class systemAntiMantingale
 
     End Sub
 
-    Public Sub vyhra(ByVal barva As Byte)
+    Public Overridable Sub vyhra(ByVal barva As Byte)
 
         hra(barva).serieAktualni = 1
         hra(barva).serieProfit = 0
@@ -133,7 +133,7 @@ Partial Public Class systemAntiMantingale
 
     End Sub
 
-    Public Sub prohra(ByVal barva As Byte)
+    Public Overridable Sub prohra(ByVal barva As Byte)
 
         'Pokud je série od 1 do MAX, tak zvyš
         If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then

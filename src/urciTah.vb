@@ -115,6 +115,21 @@ Public Class urciTah
         End Select
 
     End Function
+    ''' <summary>
+    ''' Whether the drawn number wins the even-money bet jaka, by the direct mapping: a red number
+    ''' wins for cervena, a black one for cerna, and so on. Zero wins none of the six.
+    ''' </summary>
+    Public Function vyhrava(ByVal jaka As Byte) As Boolean
+        If jeNula() Then Return False
+        Select Case jaka
+            Case deklarace.typ.cerna : Return jeCerna()
+            Case deklarace.typ.cervena : Return Not jeCerna()
+            Case deklarace.typ.suda : Return jeSude()
+            Case deklarace.typ.licha : Return Not jeSude()
+            Case deklarace.typ.nizka : Return jeNizka()
+            Case Else : Return Not jeNizka()
+        End Select
+    End Function
     Public Sub jeSamotneCislo()
 
     End Sub
