@@ -46,7 +46,7 @@ Public Class ruleta
         Next
     End Sub
 
-    Private Function systemy() As panelSystemu()
+    Function systemy() As panelSystemu()
         Return New panelSystemu() {deklarace._cMartingale, deklarace._cVelkyMartingale, deklarace._cAntiMantingale, _
             deklarace._cDalembert, deklarace._cAntiDalembert, deklarace._cFibonacci, deklarace._cAntiFibonacci, _
             deklarace._cOscar, deklarace._cdveNahoruDveDolu}
