@@ -105,7 +105,7 @@ Partial Class panelSystemu
         Me.ListViewHra.MultiSelect = False
         Me.ListViewHra.Name = "ListViewHra"
         Me.ListViewHra.Scrollable = False
-        Me.ListViewHra.Size = New System.Drawing.Size(470, 118)
+        Me.ListViewHra.Size = New System.Drawing.Size(496, 114)
         Me.ListViewHra.TabIndex = 5
         Me.ListViewHra.UseCompatibleStateImageBehavior = False
         Me.ListViewHra.View = System.Windows.Forms.View.Details
@@ -123,17 +123,17 @@ Partial Class panelSystemu
         'ColumnHeaderSerie
         '
         Me.ColumnHeaderSerie.Text = "Hraná série"
-        Me.ColumnHeaderSerie.Width = 72
+        Me.ColumnHeaderSerie.Width = 80
         '
         'ColumnHeaderProfit
         '
         Me.ColumnHeaderProfit.Text = "I série sázek nám přináší"
-        Me.ColumnHeaderProfit.Width = 140
+        Me.ColumnHeaderProfit.Width = 150
         '
         'ColumnHeaderCelkem
         '
         Me.ColumnHeaderCelkem.Text = "Celkové zisky k dnešnímu dni"
-        Me.ColumnHeaderCelkem.Width = 162
+        Me.ColumnHeaderCelkem.Width = 170
         '
         'panelSystemu
         '
@@ -147,7 +147,7 @@ Partial Class panelSystemu
         Me.Controls.Add(Me.LabelPrvniSazka)
         Me.Controls.Add(Me.LabelSystem)
         Me.Name = "panelSystemu"
-        Me.Size = New System.Drawing.Size(476, 172)
+        Me.Size = New System.Drawing.Size(502, 168)
         CType(Me.NumericUpDownSazka, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NumericUpDownSerie, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
