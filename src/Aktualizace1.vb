@@ -150,8 +150,6 @@ Public Class Aktualizace1
                 Process.Start("http://vyvojar.example")
                 End
             End If
-
-            End
         End Try
 
 

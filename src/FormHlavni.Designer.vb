@@ -213,7 +213,6 @@ Partial Class FormHlavni
         Me.ToolStripMenuItem1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.ToolStripMenuItem1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.M), System.Windows.Forms.Keys)
         Me.ToolStripMenuItem1.ShowShortcutKeys = False
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(192, 22)
         Me.ToolStripMenuItem1.Text = "O systémech v ruletě"

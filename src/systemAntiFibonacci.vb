@@ -2,7 +2,7 @@ Partial Public Class systemAntiFibonacci
     Inherits urciTah
 
     Public hra(6) As barva
-    Private radaFib(1000) As Integer
+    Private radaFib(1000) As Single
 
     Structure barva
 
@@ -129,7 +129,7 @@ Partial Public Class systemAntiFibonacci
         '1. Připočtu do Celkový PROFIT  SÉRIE SÁZKY
         hra(barva).celkemProfit = hra(barva).celkemProfit + hra(barva).serieSazka
 
-        naplnRaduFib(1)
+        naplnRaduFib(barva)
 
         'Pokud je série na začátku, tak nezvětšuj
         If hra(barva).serieAktualni < 3 Then
@@ -147,7 +147,7 @@ Partial Public Class systemAntiFibonacci
 
     Public Sub prohra(ByVal barva As Byte)
 
-        naplnRaduFib(1)
+        naplnRaduFib(barva)
 
         'Pokud je série od 1 do MAX, tak zvyš
         If hra(barva).serieAktualni < hra(barva).ZakladniSerie Then
@@ -177,7 +177,7 @@ Partial Public Class systemAntiFibonacci
     Public Sub naplnRaduFib(ByVal barva1 As Byte)
 
         radaFib(0) = 0
-        radaFib(1) = CInt(hra(barva1).zakladniSazka)
+        radaFib(1) = hra(barva1).zakladniSazka
 
         For i As Byte = 2 To hra(barva1).ZakladniSerie
 

@@ -24,6 +24,20 @@ Public Class AktualizaceTesty
         Assert.Equal("1.02", a.verzeJakaJeAktualni)
         Assert.Equal(New Byte() {3, 12, 7}, {a.nacistWWW, a.generujMax, a.generujMin})
         Assert.False(IO.File.Exists(a.SouborSVerzi))
+
+        ' No version file: the user answers No and the program goes on without an update.
+        IO.File.Delete(zdroj)
+        Dim casovac As New Timer With {.Interval = 200}
+        AddHandler casovac.Tick, Sub()
+                                     For Each tlacitko In Application.OpenForms.Cast(Of Form)().SelectMany(Function(f) f.Controls.OfType(Of Button)()).Where(Function(b) b.Text = "No").ToList()
+                                         tlacitko.PerformClick()
+                                     Next
+                                 End Sub
+        casovac.Start()
+        a.zjistiAktualizaci()
+        casovac.Stop()
+        Assert.True(a.aktualizaceNelzeZjistit)
+        Assert.False(a.aktualizaceJe)
     End Sub
 
     <Fact>

@@ -52,4 +52,22 @@ Public Class SystemyTesty
             Assert.Equal(panel.Name & String.Concat(vyhra), panel.Name & String.Concat(Enumerable.Range(0, 6).Select(Function(j) panel.ListViewHra.Items(j).SubItems(4).Text)))
         Next
     End Sub
+
+    <Fact>
+    Public Sub FibonacciRadaZeSazkyKteraSeHraje()
+        ' Each bet builds the row from its own first bet.
+        Dim s As New systemAntiFibonacci
+        For jaka = 0 To 5
+            s.hra(jaka).zakladniSazka = jaka + 1
+            s.hra(jaka).ZakladniSerie = 5
+        Next
+        s.vynulujVse()
+        s.vylosovaneCislo = 0
+        s.vypoctiTah()
+        Assert.Equal(New Single() {1, 2, 3, 4, 5, 6}, s.hra.Take(6).Select(Function(h) h.serieSazka))
+        ' A long series goes past the range of Integer.
+        Dim r = pripravenaRuleta(1, 50)
+        r.zapisCislo(0)
+        Assert.Equal("1 2 -1 -1", radek(deklarace._cFibonacci, 0))
+    End Sub
 End Class
