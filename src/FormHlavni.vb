@@ -23,8 +23,8 @@ Public Class FormHlavni
         ' The roulette panel is added before any system panel, so it comes first in the top-down
         ' flow.
         FlowLayoutPanel1.Controls.Add(deklarace._cRuleta)
-        ' A stored value other than 1 or 2 matches no Case in zmenJazyk, so the form keeps its
-        ' designer texts.
+        ' A stored value other than jazyk.cesky or jazyk.anglicky matches no Case in zmenJazyk, so the
+        ' form keeps its designer texts.
         deklarace.vybranyJazyk = My.Settings.vybranyJazyk
         zmenJazyk(deklarace.vybranyJazyk)
         deklarace._cRuleta.zmenJazyk(deklarace.vybranyJazyk)
@@ -102,21 +102,21 @@ Public Class FormHlavni
     End Sub
 
     Private Sub ČeskyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ČeskyToolStripMenuItem.Click
-        zmenJazyk(1)
+        zmenJazyk(deklarace.jazyk.cesky)
     End Sub
 
     Private Sub AnglickyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnglickyToolStripMenuItem.Click
-        zmenJazyk(2)
+        zmenJazyk(deklarace.jazyk.anglicky)
     End Sub
 
     ''' <summary>
-    ''' 1 selects Czech and 2 selects English. It stores the choice in deklarace.vybranyJazyk and
-    ''' passes it on to the roulette and system panels.
+    ''' jazyk.cesky selects Czech and jazyk.anglicky English. It stores the choice in
+    ''' deklarace.vybranyJazyk and passes it on to the roulette and system panels.
     ''' </summary>
     Sub zmenJazyk(ByVal jaky As Byte)
         Select Case jaky
-            Case 1
-                deklarace.vybranyJazyk = 1
+            Case deklarace.jazyk.cesky
+                deklarace.vybranyJazyk = deklarace.jazyk.cesky
                 Me.Text = My.Resources.jCesky.Ruleta & My.Resources.jCesky.Verze
                 ToolStripButton_jazyk.Text = My.Resources.jCesky.Jazyk
                 ToolStripVzkazy.Text = My.Resources.jCesky.Vzkazy
@@ -125,8 +125,8 @@ Public Class FormHlavni
                 deklarace._cRuleta.LabelSystem.Text = My.Resources.jCesky.Ruleta
                 deklarace._cRuleta.VymažToolStripMenuItem.Text = My.Resources.jCesky.Vymaž
                 deklarace._cRuleta.UložČíslaToolStripMenuItem.Text = My.Resources.jCesky.UlozCisla
-            Case 2
-                deklarace.vybranyJazyk = 2
+            Case deklarace.jazyk.anglicky
+                deklarace.vybranyJazyk = deklarace.jazyk.anglicky
                 Me.Text = My.Resources.jAnglicky.Ruleta & My.Resources.jCesky.Verze
                 ToolStripButton_jazyk.Text = My.Resources.jAnglicky.Jazyk
                 ToolStripVzkazy.Text = My.Resources.jAnglicky.Vzkazy

@@ -61,11 +61,11 @@ Public Class panelSystemu
     End Sub
 
     ''' <summary>
-    ''' 1 selects Czech and 2 selects English.
+    ''' jazyk.cesky selects Czech and jazyk.anglicky English.
     ''' </summary>
     Sub zmenJazyk(ByVal jaky As Byte)
         Select Case jaky
-            Case 1
+            Case deklarace.jazyk.cesky
                 LabelPrvniSazka.Text = My.Resources.jCesky.PrvniSazka
                 LabelKolikSerii.Text = My.Resources.jCesky.KolikSerii
                 ColumnHeaderSerie.Text = My.Resources.jCesky.HranaSerie
@@ -75,7 +75,7 @@ Public Class panelSystemu
                 ListViewHra.Items(deklarace.typ.cerna).Text = My.Resources.jCesky.Cerna
                 ListViewHra.Items(deklarace.typ.licha).Text = My.Resources.jCesky.Licha
                 ListViewHra.Items(deklarace.typ.suda).Text = My.Resources.jCesky.Suda
-            Case 2
+            Case deklarace.jazyk.anglicky
                 LabelPrvniSazka.Text = My.Resources.jAnglicky.PrvniSazka
                 LabelKolikSerii.Text = My.Resources.jAnglicky.KolikSerii
                 ColumnHeaderSerie.Text = My.Resources.jAnglicky.HranaSerie

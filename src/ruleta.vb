@@ -145,15 +145,16 @@ Public Class ruleta
     End Sub
 
     ''' <summary>
-    ''' 1 selects Czech and 2 selects English, for the texts that FormHlavni.zmenJazyk leaves.
+    ''' jazyk.cesky selects Czech and jazyk.anglicky English, for the texts that
+    ''' FormHlavni.zmenJazyk leaves.
     ''' </summary>
     Sub zmenJazyk(ByVal jaky As Byte)
         Select Case jaky
-            Case 1
+            Case deklarace.jazyk.cesky
                 NačtiČíslaToolStripMenuItem.Text = My.Resources.jCesky.NactiCisla
                 NápovědaToolStripMenuItem.Text = My.Resources.jCesky.Nápověda
                 OpenFileDialog1.Title = My.Resources.jCesky.ImportCisel
-            Case 2
+            Case deklarace.jazyk.anglicky
                 NačtiČíslaToolStripMenuItem.Text = My.Resources.jAnglicky.NactiCisla
                 NápovědaToolStripMenuItem.Text = My.Resources.jAnglicky.Nápověda
                 OpenFileDialog1.Title = My.Resources.jAnglicky.ImportCisel

@@ -7,12 +7,12 @@ Public Class FormHlavniTesty
     Public Sub AnglickyACesky()
         Dim f As New FormHlavni
         Dim panely = deklarace._cRuleta.systemy()
-        f.zmenJazyk(2)
+        f.zmenJazyk(deklarace.jazyk.anglicky)
         Assert.Equal({"Roulette 1.00", "Systems", "Exit", "Roulette", "Clear", "Save numbers", "Loading numbers", "Help"},
                      {f.Text, f.ToolStripSpekulace.Text, f.ToolStripKonec.Text, deklarace._cRuleta.LabelSystem.Text, deklarace._cRuleta.VymažToolStripMenuItem.Text,
                       deklarace._cRuleta.UložČíslaToolStripMenuItem.Text, deklarace._cRuleta.NačtiČíslaToolStripMenuItem.Text, deklarace._cRuleta.NápovědaToolStripMenuItem.Text})
         Assert.All(panely, Sub(p) Assert.Equal({"1st bet is:", "Series played", "Red"}, {p.LabelPrvniSazka.Text, p.ColumnHeaderSerie.Text, p.ListViewHra.Items(0).Text}))
-        f.zmenJazyk(1)
+        f.zmenJazyk(deklarace.jazyk.cesky)
         Assert.Equal({"Ruleta 1.00", "Systémy", "Konec", "Ruleta", "Vymaž", "Ulož čísla", "Načtení čísel", "Nápověda"},
                      {f.Text, f.ToolStripSpekulace.Text, f.ToolStripKonec.Text, deklarace._cRuleta.LabelSystem.Text, deklarace._cRuleta.VymažToolStripMenuItem.Text,
                       deklarace._cRuleta.UložČíslaToolStripMenuItem.Text, deklarace._cRuleta.NačtiČíslaToolStripMenuItem.Text, deklarace._cRuleta.NápovědaToolStripMenuItem.Text})
@@ -37,9 +37,9 @@ Public Class FormHlavniTesty
     Public Sub KonecUlozJazyk()
         Dim f As New FormHlavni
         Dim okno = f.Handle
-        f.zmenJazyk(2)
+        f.zmenJazyk(deklarace.jazyk.anglicky)
         f.ToolStripKonec.PerformClick()
-        Assert.Equal(CByte(2), WindowsApplication1.My.MySettings.Default.vybranyJazyk)
-        f.zmenJazyk(1)
+        Assert.Equal(CByte(deklarace.jazyk.anglicky), WindowsApplication1.My.MySettings.Default.vybranyJazyk)
+        f.zmenJazyk(deklarace.jazyk.cesky)
     End Sub
 End Class
