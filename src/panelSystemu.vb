@@ -23,7 +23,7 @@ Public Class panelSystemu
         ' The designer's values raise this before the system is set.
         If m_system Is Nothing Then Return
         Dim hra As Array = m_system.hra
-        For i As Integer = 0 To 5
+        For i As Integer = deklarace.typ.cervena To deklarace.typ.vysoka
             ' The rows are structures: change a copy and put it back.
             Dim radek As Object = hra.GetValue(i)
             radek.zakladniSazka = NumericUpDownSazka.Value
@@ -51,7 +51,7 @@ Public Class panelSystemu
     End Sub
 
     Private Sub zobraz()
-        For i As Integer = 0 To 5
+        For i As Integer = deklarace.typ.cervena To deklarace.typ.vysoka
             Dim radek As Object = m_system.hra(i)
             ListViewHra.Items(i).SubItems(1).Text = radek.serieSazka
             ListViewHra.Items(i).SubItems(2).Text = radek.serieAktualni
