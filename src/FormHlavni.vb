@@ -137,15 +137,9 @@ Public Class FormHlavni
                 deklarace._cRuleta.UložČíslaToolStripMenuItem.Text = My.Resources.jAnglicky.UlozCisla
         End Select
         deklarace._cRuleta.zmenJazyk(jaky)
-        deklarace._cMartingale.zmenJazyk(jaky)
-        deklarace._cDalembert.zmenJazyk(jaky)
-        deklarace._cVelkyMartingale.zmenJazyk(jaky)
-        deklarace._cAntiMantingale.zmenJazyk(jaky)
-        deklarace._cFibonacci.zmenJazyk(jaky)
-        deklarace._cAntiDalembert.zmenJazyk(jaky)
-        deklarace._cAntiFibonacci.zmenJazyk(jaky)
-        deklarace._cOscar.zmenJazyk(jaky)
-        deklarace._cdveNahoruDveDolu.zmenJazyk(jaky)
+        For Each panel As panelSystemu In deklarace._cRuleta.systemy()
+            panel.zmenJazyk(jaky)
+        Next
     End Sub
 
     ''' <summary>
